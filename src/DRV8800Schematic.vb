@@ -1,0 +1,3 @@
+Public Class DRV8800Schematic
+
+End Class

@@ -1,0 +1,3 @@
+Public Class DRV8801Schematic
+
+End Class
