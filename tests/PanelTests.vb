@@ -22,6 +22,7 @@ Public Class StartTests
                                   shown.Close()
                               End Sub
         look.Start()
+        ' The program's own start: My.Application creates the main form and runs it until it closes.
         WindowsApplication1.My.MyApplication.Main(New String() {})
 
         Assert.True(visible)
@@ -109,13 +110,14 @@ Public Class PanelTests
         Next
     End Sub
 
+    ' The text of each message box, as Mono's MessageBox form keeps it.
     Function Messages() As String()
         Return dialogs.Where(Function(d) d.GetType().Name = "MessageBoxForm").Select(Function(d) CStr(d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d))).ToArray()
     End Function
 
-    Sub Pump(ByVal done As Func(Of Boolean), Optional ByVal milliseconds As Integer = 3000)
+    Sub Pump(ByVal done As Func(Of Boolean))
         Dim clock As Stopwatch = Stopwatch.StartNew()
-        While Not done() AndAlso clock.ElapsedMilliseconds < milliseconds
+        While Not done() AndAlso clock.ElapsedMilliseconds < 3000
             Application.DoEvents()
             Thread.Sleep(10)
         End While
@@ -276,24 +278,28 @@ Public Class PanelTests
 
     <Fact>
     Public Sub ErrorsAreReported()
-        ' No port chosen.
+        ' No port chosen. A failed Connect still arms the timers, whose sends report the closed port.
         panel.cmbComPorts.SelectedIndex = -1
         panel.ConnectToolStripMenuItem.PerformClick()
+        Pump(Function() Not (panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled))
         Assert.StartsWith("Please Select COM Port from Drop Down List", Messages()(0))
         Assert.Equal("Connect", panel.ConnectToolStripMenuItem.Text)
 
         ' A port that cannot open.
         panel.cmbComPorts.Items.Add("/dev/ttyUSB-missing")
         panel.cmbComPorts.SelectedItem = "/dev/ttyUSB-missing"
+        dialogs.Clear()
         panel.ConnectToolStripMenuItem.PerformClick()
-        Assert.StartsWith("Com/dev/ttyUSB-missing is not available.", Messages().Last())
+        Pump(Function() Not (panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled))
+        Assert.StartsWith("Com/dev/ttyUSB-missing is not available.", Messages()(0))
         Assert.Equal("Connect", panel.ConnectToolStripMenuItem.Text)
 
         ' Send with the port closed.
+        dialogs.Clear()
         Click(panel.PictureBox5)
         panel.btnDebugSend.PerformClick()
-        Assert.Equal("No COM Port Open.", Messages().Last())
-        Assert.Equal("Connect Error", dialogs.Last().Text)
+        Assert.Equal({"No COM Port Open."}, Messages())
+        Assert.Equal("Connect Error", dialogs(0).Text)
 
         ' No reply.
         Connect()
