@@ -113,7 +113,8 @@ Public Class DRV8801EVM
                 End If
             End With
             ' Loads a reset command into the debug boxes, so a manual Send right after connecting
-            ' transmits F1 00 00 00 00. The timer ticks armed below overwrite these boxes.
+            ' transmits F1 00 00 00 00. The timer ticks armed below, once the port is open, overwrite
+            ' these boxes.
             txtByte0.Text = Int2Hex(RESET_MCU)
             txtByte1.Text = 0
             txtByte2.Text = 0
@@ -128,9 +129,11 @@ Public Class DRV8801EVM
         '*******************************************************************************
         'Enable all serial port interrupts
         '*******************************************************************************
-        Timer1.Enabled = True
-        Timer2.Enabled = True
-        Timer3.Enabled = True
+        If (SerialPort.IsOpen = True) Then
+            Timer1.Enabled = True
+            Timer2.Enabled = True
+            Timer3.Enabled = True
+        End If
 
     End Sub
 
@@ -427,6 +430,9 @@ Public Class DRV8801EVM
         If (rctEnable.BackColor = Color.LimeGreen) Then
             txtByte1.Text = Int2Hex(255)
             txtByte2.Text = Int2Hex(255)
+        ElseIf (rctEnable.BackColor = Color.Orange) Then
+            txtByte1.Text = Int2Hex(numPWMenable.Value)
+            txtByte2.Text = 0
         Else
             txtByte1.Text = 0
             txtByte2.Text = 0
@@ -449,6 +455,9 @@ Public Class DRV8801EVM
             txtByte2.Text = Int2Hex(255)
         ElseIf (rctPhase.BackColor = Color.Red) Then
             txtByte1.Text = 0
+            txtByte2.Text = 0
+        Else
+            txtByte1.Text = Int2Hex(numPWMphase.Value)
             txtByte2.Text = 0
         End If
 
@@ -543,8 +552,9 @@ Public Class DRV8801EVM
     '*******************************************************************************
     Private Sub btnDebugSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDebugSend.Click
         Dim i As Integer
-        ' Each box must hold a hex value from 0 to FF, as written by Int2Hex. These conversions
-        ' run before any On Error statement, so a bad entry raises out of this method.
+        ' Each box must hold a hex value from 0 to FF, as written by Int2Hex. A bad entry goes to
+        ' BadByte and nothing is sent.
+        On Error GoTo BadByte
         newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString, 16))
         newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString, 16))
         newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString, 16))
@@ -557,8 +567,12 @@ Public Class DRV8801EVM
 
         SerialPort.Write(newMsg, 0, 5)
         On Error GoTo ComNoAck
-        ' The board is expected to answer each five-byte command with three bytes.
-        SerialPort.Read(buffer, 0, 3)
+        ' The board is expected to answer each five-byte command with three bytes, which may
+        ' arrive over more than one read.
+        i = 0
+        Do While i < 3
+            i += SerialPort.Read(buffer, i, 3 - i)
+        Loop
 
         stsComAck.Text = ""
         ' Shows the reply as hex, so bytes 1, 0 and 255 give "1 - 0 - FF - ".
@@ -576,6 +590,10 @@ ComError:
         Exit Sub
 ComNoAck:
         stsComAck.Text = "No Reception From Previous Message"
+
+        Exit Sub
+BadByte:
+        MsgBox("Please enter each byte as a hex value from 0 to FF." & vbNewLine & Err.Description)
 
         Exit Sub
 

@@ -153,9 +153,15 @@ Public Class PanelTests
         Assert.Equal(9600, panel.SerialPort.BaudRate)
         Assert.Equal({"00-01-00-00-00", "01-00-00-00-00", "02-00-00-00-00"}, sent.OrderBy(Function(c) c))
 
+        ' Disconnect sends nothing more, and a reconnect resends partial slider values as they are.
+        Slide(panel.numPWMenable, 128)
+        Slide(panel.numPWMphase, 200)
+        Assert.Equal({"01-80-00-00-00", "02-C8-00-00-00"}, {NextCommand(), NextCommand()})
         panel.ConnectToolStripMenuItem.PerformClick()
         Assert.Equal("Connect", panel.ConnectToolStripMenuItem.Text)
         Assert.False(panel.SerialPort.IsOpen)
+        Assert.False(panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled)
+        Assert.Equal({"00-01-00-00-00", "01-80-00-00-00", "02-C8-00-00-00"}, Connect().OrderBy(Function(c) c))
     End Sub
 
     <Fact>
@@ -278,10 +284,10 @@ Public Class PanelTests
 
     <Fact>
     Public Sub ErrorsAreReported()
-        ' No port chosen. A failed Connect still arms the timers, whose sends report the closed port.
+        ' No port chosen. A failed Connect arms no timer, so nothing is sent to the closed port.
         panel.cmbComPorts.SelectedIndex = -1
         panel.ConnectToolStripMenuItem.PerformClick()
-        Pump(Function() Not (panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled))
+        Assert.False(panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled)
         Assert.StartsWith("Please Select COM Port from Drop Down List", Messages()(0))
         Assert.Equal("Connect", panel.ConnectToolStripMenuItem.Text)
 
@@ -290,7 +296,6 @@ Public Class PanelTests
         panel.cmbComPorts.SelectedItem = "/dev/ttyUSB-missing"
         dialogs.Clear()
         panel.ConnectToolStripMenuItem.PerformClick()
-        Pump(Function() Not (panel.Timer1.Enabled OrElse panel.Timer2.Enabled OrElse panel.Timer3.Enabled))
         Assert.StartsWith("Com/dev/ttyUSB-missing is not available.", Messages()(0))
         Assert.Equal("Connect", panel.ConnectToolStripMenuItem.Text)
 
