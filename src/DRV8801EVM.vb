@@ -47,7 +47,7 @@ Public Class DRV8801EVM
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DRV8801EVM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim NumComPorts As Integer
         Dim COMPortCount As Integer
 
@@ -145,10 +145,7 @@ Public Class DRV8801EVM
         ' btnDebugSend_Click parses these back with base 16.
         Return (Integrus).ToString("X")
     End Function
-    ''' <summary>
-    ''' Handles rctMode1.Click despite its name.
-    ''' </summary>
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rctMode1.Click
+    Private Sub rctMode1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rctMode1.Click
 
         'Interrupt to raise the events in the timer
         Timer1.Enabled = True
@@ -259,10 +256,10 @@ Public Class DRV8801EVM
     End Sub
 
     ''' <summary>
-    ''' Bound to Click rather than CheckedChanged, so setting Checked in code, as numPWMphase_Scroll
-    ''' and rctPhase_Click do, does not re-enter this handler.
+    ''' Bound to Click, so setting Checked in code, as numPWMphase_Scroll and rctPhase_Click do,
+    ''' does not re-enter this handler.
     ''' </summary>
-    Private Sub rdForward_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdForward.Click, rdReverse.Click
+    Private Sub rdForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdForward.Click, rdReverse.Click
         'Run Timer3
         Timer3.Enabled = True
 
@@ -284,7 +281,7 @@ Public Class DRV8801EVM
 
     ''' <summary>
     ''' Bound to CheckedChanged, so this also runs when rdFast is set in code or is unchecked by
-    ''' choosing rdSlow. Its colours must agree with those set in the rctMode1 handler.
+    ''' choosing rdSlow. Its colours must agree with those set in rctMode1_Click.
     ''' </summary>
     Private Sub rdFast_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdFast.CheckedChanged
 
@@ -360,7 +357,7 @@ Public Class DRV8801EVM
         End If
     End Sub
 
-    Private Sub PictureBox5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         ' Clicking the small white box shows or hides the debug group and the status strip.
         If (grpBoxDebug.Visible = True) Then
             grpBoxDebug.Visible = False
@@ -511,7 +508,7 @@ Public Class DRV8801EVM
     Private Sub numPWMphase_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPWMphase.Scroll
 
         ' Values above 122 count as forward and the rest as reverse. Setting the radio buttons
-        ' here does not run rdForward_CheckedChanged, which listens for Click.
+        ' here does not run rdForward_Click.
         If numPWMphase.Value > 122 Then
             rdForward.Checked = True
         ElseIf numPWMphase.Value <= 122 Then
