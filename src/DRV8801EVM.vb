@@ -48,24 +48,24 @@ Public Class DRV8801EVM
     End Sub
 
     Private Sub DRV8801EVM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim NumComPorts As Integer
-        Dim COMPortCount As Integer
+        Dim PortIndex As Integer
+        Dim SelectedPortIndex As Integer
 
-        COMPortCount = 0
+        SelectedPortIndex = 0
 
         Dim COMListing As String() = IO.Ports.SerialPort.GetPortNames()
-        For NumComPorts = 0 To (UBound(COMListing))
-            cmbComPorts.Items.Add(COMListing(NumComPorts))
+        For PortIndex = 0 To (UBound(COMListing))
+            cmbComPorts.Items.Add(COMListing(PortIndex))
             ' COM4 is preselected when present; otherwise the first listed port is.
-            If COMListing(NumComPorts) = "COM4" Then
-                COMPortCount = NumComPorts
+            If COMListing(PortIndex) = "COM4" Then
+                SelectedPortIndex = PortIndex
             End If
 
 
         Next
         ' With no ports listed, SelectedIndex 0 would be out of range.
         If cmbComPorts.Items.Count > 0 Then
-            cmbComPorts.SelectedIndex = COMPortCount
+            cmbComPorts.SelectedIndex = SelectedPortIndex
         End If
 
         MS_Resolution = 4
@@ -140,10 +140,10 @@ Public Class DRV8801EVM
     '*******************************************************************************
     ' DRV8801 Customer Software
     '*******************************************************************************
-    Public Function Int2Hex(ByVal Integrus As Integer) As String
+    Public Function Int2Hex(ByVal Value As Integer) As String
         ' Uppercase hex with no prefix or padding: 255 gives "FF" and 1 gives "1".
         ' btnDebugSend_Click parses these back with base 16.
-        Return (Integrus).ToString("X")
+        Return Value.ToString("X")
     End Function
     Private Sub rctMode1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rctMode1.Click
 
