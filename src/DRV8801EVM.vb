@@ -552,11 +552,11 @@ Public Class DRV8801EVM
         ' Each box must hold a hex value from 0 to FF, as written by Int2Hex. A bad entry goes to
         ' BadByte and nothing is sent.
         On Error GoTo BadByte
-        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString, 16))
-        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString, 16))
-        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString, 16))
-        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text.ToString, 16))
-        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text.ToString, 16))
+        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text, 16))
+        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text, 16))
+        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text, 16))
+        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text, 16))
+        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text, 16))
 
         ' Write failures, such as a closed port, go to ComError. Once the write succeeds, a reply
         ' missing after the 100 ms ReadTimeout goes to ComNoAck.
@@ -581,7 +581,7 @@ Public Class DRV8801EVM
 
 
 ComError:
-        i = MsgBox("No COM Port Open.", , "Connect Error")
+        MsgBox("No COM Port Open.", , "Connect Error")
         CommError = True
 
         Exit Sub
